@@ -18,9 +18,9 @@ Public Enum EnabledLogLevels
     ''' </summary>
     Off = 0
     Critical = LogLevel.Critical
-    [Error] = Critical Or [LogLevel].Error
-    Warning = [Error] Or [LogLevel].Warning
-    Information = Warning Or [LogLevel].Information
-    Trace = Information Or [LogLevel].Trace
+    [Error] = Critical Or LogLevel.Error
+    Warning = [Error] Or LogLevel.Warning
+    Information = Warning Or LogLevel.Information
+    Trace = Information Or LogLevel.Trace
     All = -1
 End Enum
